@@ -1,0 +1,3 @@
+Public Class OverlayForm
+
+End Class
